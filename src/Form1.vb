@@ -1,0 +1,288 @@
+Public Class Form1
+    Private en As Boolean = False
+    ''' <summary>
+    ''' a, b, c and d hold the left operand for +, -, * and / in that order, and 0 means no
+    ''' operation is waiting. m is the memory slot, where 0 also means empty.
+    ''' </summary>
+    Private a, b, c, d, m As Double
+    Private zarez As Boolean = False
+    ''' <summary>
+    ''' This is the decimal place the next digit fills after the point, so 1 means tenths.
+    ''' </summary>
+    Private zr As Integer = 1
+    Private jed As Boolean = False
+
+
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
+        ' The keypad starts disabled, so this key must be pressed first.
+        If en = False Then
+            Button1.Enabled = True
+            Button2.Enabled = True
+            Button3.Enabled = True
+            Button4.Enabled = True
+            Button5.Enabled = True
+            Button6.Enabled = True
+            Button7.Enabled = True
+            Button8.Enabled = True
+            Button9.Enabled = True
+            Button10.Enabled = True
+            Button11.Enabled = True
+            Button12.Enabled = True
+            Button11.Enabled = True
+            Button12.Enabled = True
+            Button13.Enabled = True
+            Button14.Enabled = True
+            Button15.Enabled = True
+            Button16.Enabled = True
+            Button17.Enabled = True
+            Button18.Enabled = True
+            Button19.Enabled = True
+            Button20.Enabled = True
+            Button21.Enabled = True
+            Button22.Enabled = True
+            Button23.Enabled = True
+            Button24.Enabled = True
+            Button25.Enabled = True
+            en = True
+        End If
+        ' Only the display and the decimal state reset here. a, b, c, d and m keep their values.
+        TextBox1.Text = "0"
+        zarez = False
+        zr = 1
+    End Sub
+
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        TextBox1.Text = CDbl(TextBox1.Text) * (-1)
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If zarez = False Then
+            ' Before the point, a digit shifts the value one place left. For example, 12 becomes
+            ' 12 * 10 + 1 = 121.
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 1
+        End If
+        If zarez = True Then
+            ' After the point, a digit adds digit * 10^-zr. For example, 1.2 with zr = 2 becomes
+            ' 1.2 + 0.01 * 1 = 1.21 and zr becomes 3.
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 1
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 2
+        End If
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 2
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 3
+        End If
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 3
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 4
+        End If
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 4
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 5
+        End If
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 5
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 6
+        End If
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 6
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 7
+        End If
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 7
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 8
+        End If
+
+        If zarez = True Then
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 8
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 9
+        End If
+            If zarez = True Then
+                TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 9
+                zr = zr + 1
+            End If
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        If zarez = False Then
+            TextBox1.Text = CDbl(TextBox1.Text) * 10
+        End If
+        If zarez = True Then
+            ' This adds nothing, but moving zr on makes the next digit land one place further
+            ' right.
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 0
+            zr = zr + 1
+        End If
+    End Sub
+
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
+        ' A display of 0 stores nothing, so the + stays unarmed. A second + is ignored while a is
+        ' set.
+        If a = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            a = TextBox1.Text
+            TextBox1.Text = "0"
+            zarez = False
+            zr = 1
+        End If
+    End Sub
+
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
+        If b = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            b = TextBox1.Text
+            TextBox1.Text = "0"
+            zarez = False
+            zr = 1
+        End If
+    End Sub
+
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        If c = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            c = TextBox1.Text
+            TextBox1.Text = "0"
+            zarez = False
+            zr = 1
+        End If
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        If d = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            d = TextBox1.Text
+            TextBox1.Text = "0"
+            zarez = False
+            zr = 1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The pending operations run in the order +, -, *, / and each one uses the result of the one
+    ''' before. For example, with a = 2, c = 3 and 4 on the display, 4 + 2 = 6 and then 6 * 3 = 18.
+    ''' Each operand is set back to 0 once it is used.
+    ''' </summary>
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
+        If a <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = CDbl(TextBox1.Text) + a
+            a = 0
+            zarez = False
+            zr = 1
+        End If
+        If b <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = b - CDbl(TextBox1.Text)
+            b = 0
+            zarez = False
+            zr = 1
+        End If
+        If c <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = CDbl(TextBox1.Text) * c
+            c = 0
+            zarez = False
+            zr = 1
+        End If
+        
+        ' Division by zero gives Infinity here. The checks above and below this one refuse to act
+        ' on that text.
+        If d <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = d / CDbl(TextBox1.Text)
+            d = 0
+            zarez = False
+            zr = 1
+        End If
+    End Sub
+
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        ' A pending operand survives this, so a later = still applies it to the new entry.
+        TextBox1.Text = "0"
+        zarez = False
+        zr = 1
+    End Sub
+
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        TextBox1.Text = CDbl(TextBox1.Text) * CDbl(TextBox1.Text)
+    End Sub
+
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        TextBox1.Text = 1 / CDbl(TextBox1.Text)
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        ' A negative input gives NaN.
+        TextBox1.Text = Math.Sqrt(CDbl(TextBox1.Text))
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        ' A second press keeps zr, so it has no further effect.
+        zarez = True
+    End Sub
+
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
+        ' A zero is not stored because m = 0 already means empty. A nonzero value replaces m
+        ' rather than being added to it.
+        If CDbl(TextBox1.Text) <> 0 Then
+            m = TextBox1.Text
+            Label1.Text = "M"
+        End If
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        m = 0
+        Label1.Text = ""
+    End Sub
+
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
+        m = 0
+        Label1.Text = ""
+    End Sub
+
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
+        ' zarez and zr are left unchanged, so later digit keys keep extending the recalled value.
+        If m <> 0 Then
+            TextBox1.Text = m
+        End If
+    End Sub
+End Class
