@@ -58,94 +58,94 @@ Public Class Form1
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If zarez = False Then
             ' Before the point, a digit shifts the value one place left. For example, 12 becomes
-            ' 12 * 10 + 1 = 121.
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 1
+            ' 12 * 10 + 1 = 121, and -12 becomes -12 * 10 - 1 = -121.
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 1
         End If
         If zarez = True Then
-            ' After the point, a digit adds digit * 10^-zr. For example, 1.2 with zr = 2 becomes
-            ' 1.2 + 0.01 * 1 = 1.21 and zr becomes 3.
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 1
+            ' After the point, a digit adds digit * 10^-zr, or takes it away from a negative value.
+            ' For example, 1.2 with zr = 2 becomes 1.2 + 0.01 * 1 = 1.21 and zr becomes 3.
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 1
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 2
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 2
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 2
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 2
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 3
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 3
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 3
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 3
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 4
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 4
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 4
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 4
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 5
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 5
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 5
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 5
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 6
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 6
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 6
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 6
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 7
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 7
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 7
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 7
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 8
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 8
         End If
 
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 8
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 8
             zr = zr + 1
         End If
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         If zarez = False Then
-            TextBox1.Text = CDbl(TextBox1.Text) * 10 + 9
+            TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 9
         End If
             If zarez = True Then
-                TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 9
+                TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 9
                 zr = zr + 1
             End If
     End Sub

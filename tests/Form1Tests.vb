@@ -46,6 +46,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub PlusMinusChangesTheSign()
         Assert.Equal("-5", Press("Button26", "Button7", "Button13"))
+        ' Digits typed after it, before and after the point, extend the negative number.
+        Assert.Equal("-52.3", Press("Button6", "Button5", "Button10"))
     End Sub
 
     <Fact>
