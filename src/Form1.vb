@@ -1,10 +1,10 @@
 Public Class Form1
     Private en As Boolean = False
     ''' <summary>
-    ''' a, b, c and d hold the left operand for +, -, * and / in that order, and 0 means no
-    ''' operation is waiting. m is the memory slot, where 0 also means empty.
+    ''' a, b, c and d hold the left operand for +, -, * and / in that order, and Nothing means no
+    ''' operation is waiting. m is the memory slot, where 0 means empty.
     ''' </summary>
-    Private a, b, c, d, m As Double
+    Private a, b, c, d As Double?, m As Double
     Private zarez As Boolean = False
     ''' <summary>
     ''' This is the decimal place the next digit fills after the point, so 1 means tenths.
@@ -163,9 +163,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
-        ' A display of 0 stores nothing, so the + stays unarmed. A second + is ignored while a is
-        ' set.
-        If a = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        ' A second + is ignored while a is set.
+        If a Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             a = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
@@ -174,7 +173,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
-        If b = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If b Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             b = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
@@ -183,7 +182,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
-        If c = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If c Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             c = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
@@ -192,7 +191,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
-        If d = 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If d Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             d = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
@@ -206,30 +205,30 @@ Public Class Form1
     ''' Each operand is set back to 0 once it is used.
     ''' </summary>
     Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
-        If a <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If a IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = CDbl(TextBox1.Text) + a
-            a = 0
+            a = Nothing
             zarez = False
             zr = 1
         End If
-        If b <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If b IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = b - CDbl(TextBox1.Text)
-            b = 0
+            b = Nothing
             zarez = False
             zr = 1
         End If
-        If c <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If c IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = CDbl(TextBox1.Text) * c
-            c = 0
+            c = Nothing
             zarez = False
             zr = 1
         End If
         
         ' Division by zero gives Infinity here. The checks above and below this one refuse to act
         ' on that text.
-        If d <> 0 And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+        If d IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = d / CDbl(TextBox1.Text)
-            d = 0
+            d = Nothing
             zarez = False
             zr = 1
         End If

@@ -96,8 +96,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ZeroArmsNoOperatorAndStoresNothing()
-        Assert.Equal("5", Press("Button26", "Button20", "Button7", "Button21"))
+    Public Sub ZeroIsALeftOperandButIsNotStoredInMemory()
+        Assert.Equal("-5", Press("Button26", "Button20", "Button7", "Button21"))
+        Assert.Equal("0", Press("Button26", "Button19", "Button7", "Button21"))
+        Assert.Equal("0", Press("Button26", "Button18", "Button7", "Button21"))
         Press("Button26", "Button25")
         Assert.Equal("", MemorySign())
     End Sub
