@@ -163,7 +163,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
-        ' A second + is ignored while a is set.
+        ' A waiting operation is applied first, as = does, so 5 + 3 - 2 = gives 6.
+        Button21_Click(sender, e)
         If a Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             a = TextBox1.Text
             TextBox1.Text = "0"
@@ -173,6 +174,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
+        Button21_Click(sender, e)
         If b Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             b = TextBox1.Text
             TextBox1.Text = "0"
@@ -182,6 +184,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        Button21_Click(sender, e)
         If c Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             c = TextBox1.Text
             TextBox1.Text = "0"
@@ -191,6 +194,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Button21_Click(sender, e)
         If d Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             d = TextBox1.Text
             TextBox1.Text = "0"
@@ -201,8 +205,8 @@ Public Class Form1
 
     ''' <summary>
     ''' The pending operations run in the order +, -, *, / and each one uses the result of the one
-    ''' before. For example, with a = 2, c = 3 and 4 on the display, 4 + 2 = 6 and then 6 * 3 = 18.
-    ''' Each operand is set back to 0 once it is used.
+    ''' before. Each operator key runs this first, so only one operation waits at a time.
+    ''' Each operand is set back to Nothing once it is used.
     ''' </summary>
     Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         If a IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then

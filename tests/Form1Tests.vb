@@ -56,8 +56,9 @@ Public Class Form1Tests
         Assert.Equal("5", Press("Button26", "Button1", "Button20", "Button6", "Button21"))
         Assert.Equal("14", Press("Button26", "Button1", "Button19", "Button6", "Button21"))
         Assert.Equal("4", Press("Button26", "Button8", "Button18", "Button6", "Button21"))
-        ' (4 + 2) * 3, as the comment on Button21_Click says.
-        Assert.Equal("18", Press("Button26", "Button6", "Button22", "Button10", "Button19", "Button2", "Button21"))
+        ' An operator applies the one that waits: (2 + 3) * 4, and 5 + 3 - 2.
+        Assert.Equal("20", Press("Button26", "Button6", "Button22", "Button10", "Button19", "Button2", "Button21"))
+        Assert.Equal("6", Press("Button26", "Button7", "Button22", "Button10", "Button20", "Button6", "Button21"))
     End Sub
 
     <Fact>
