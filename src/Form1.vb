@@ -283,9 +283,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
-        ' zarez and zr are left unchanged, so later digit keys keep extending the recalled value.
+        ' As after =, the decimal state resets, so a later digit extends the recalled value.
         If m <> 0 Then
             TextBox1.Text = m
+            zarez = False
+            zr = 1
         End If
     End Sub
 End Class
