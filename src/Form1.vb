@@ -45,10 +45,14 @@ Public Class Form1
             Button25.Enabled = True
             en = True
         End If
-        ' Only the display and the decimal state reset here. a, b, c, d and m keep their values.
+        ' The display, the decimal state and a waiting operation reset here. m keeps its value.
         TextBox1.Text = "0"
         zarez = False
         zr = 1
+        a = Nothing
+        b = Nothing
+        c = Nothing
+        d = Nothing
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click

@@ -62,9 +62,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ClearEntryKeepsThePendingOperation()
+    Public Sub ClearEntryKeepsThePendingOperationAndAllClearDropsIt()
         Assert.Equal("0", Press("Button26", "Button12", "Button20", "Button7", "Button14"))
         Assert.Equal("6", Press("Button10", "Button21"))
+        Assert.Equal("3", Press("Button7", "Button22", "Button26", "Button10", "Button21"))
     End Sub
 
     <Fact>
