@@ -268,11 +268,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
-        ' A zero is not stored because m = 0 already means empty. A nonzero value replaces m
-        ' rather than being added to it.
+        ' A zero is not added because m = 0 already means empty. A nonzero value is added to m,
+        ' and a sum of 0 empties it.
         If CDbl(TextBox1.Text) <> 0 Then
-            m = TextBox1.Text
-            Label1.Text = "M"
+            m = m + CDbl(TextBox1.Text)
+            Label1.Text = If(m <> 0, "M", "")
         End If
     End Sub
 
@@ -282,8 +282,8 @@ Public Class Form1
     End Sub
 
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
-        m = 0
-        Label1.Text = ""
+        m = m - CDbl(TextBox1.Text)
+        Label1.Text = If(m <> 0, "M", "")
     End Sub
 
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click

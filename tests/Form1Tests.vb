@@ -81,6 +81,9 @@ Public Class Form1Tests
         Press("Button26", "Button7", "Button25")
         Assert.Equal("M", MemorySign())
         Assert.Equal("5", Press("Button14", "Button24"))
+        ' M+ adds the display to the memory and M- takes it away: 5 + 3 - 2.
+        Assert.Equal("6", Press("Button14", "Button10", "Button25", "Button14", "Button6", "Button23",
+                                "Button14", "Button24"))
         Press("Button4")
         Assert.Equal("", MemorySign())
         Assert.Equal("0", Press("Button14", "Button24"))
