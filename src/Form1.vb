@@ -268,8 +268,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
-        ' A zero is not added because m = 0 already means empty. A nonzero value is added to m,
-        ' and a sum of 0 empties it.
+        ' The display is added to m. As m = 0 means empty, a sum of 0 clears the M sign.
         If CDbl(TextBox1.Text) <> 0 Then
             m = m + CDbl(TextBox1.Text)
             Label1.Text = If(m <> 0, "M", "")
