@@ -1,10 +1,10 @@
 Public Class Form1
     Private en As Boolean = False
     ''' <summary>
-    ''' a, b, c and d hold the left operand for +, -, * and / in that order, and Nothing means no
-    ''' operation is waiting. m is the memory slot, where 0 means empty.
+    ''' augend, minuend, multiplicand and dividend hold the left operand of +, -, * and /, and
+    ''' Nothing means no operation is waiting. m is the memory slot, where 0 means empty.
     ''' </summary>
-    Private a, b, c, d As Double?, m As Double
+    Private augend, minuend, multiplicand, dividend As Double?, m As Double
     Private zarez As Boolean = False
     ''' <summary>
     ''' This is the decimal place the next digit fills after the point, so 1 means tenths.
@@ -49,10 +49,10 @@ Public Class Form1
         TextBox1.Text = "0"
         zarez = False
         zr = 1
-        a = Nothing
-        b = Nothing
-        c = Nothing
-        d = Nothing
+        augend = Nothing
+        minuend = Nothing
+        multiplicand = Nothing
+        dividend = Nothing
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
@@ -169,8 +169,8 @@ Public Class Form1
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         ' A waiting operation is applied first, as = does, so 5 + 3 - 2 = gives 6.
         Button21_Click(sender, e)
-        If a Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            a = TextBox1.Text
+        If augend Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            augend = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
             zr = 1
@@ -179,8 +179,8 @@ Public Class Form1
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         Button21_Click(sender, e)
-        If b Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            b = TextBox1.Text
+        If minuend Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            minuend = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
             zr = 1
@@ -189,8 +189,8 @@ Public Class Form1
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         Button21_Click(sender, e)
-        If c Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            c = TextBox1.Text
+        If multiplicand Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            multiplicand = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
             zr = 1
@@ -199,8 +199,8 @@ Public Class Form1
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         Button21_Click(sender, e)
-        If d Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            d = TextBox1.Text
+        If dividend Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            dividend = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
             zr = 1
@@ -213,30 +213,30 @@ Public Class Form1
     ''' Each operand is set back to Nothing once it is used.
     ''' </summary>
     Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
-        If a IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            TextBox1.Text = CDbl(TextBox1.Text) + a
-            a = Nothing
+        If augend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = CDbl(TextBox1.Text) + augend
+            augend = Nothing
             zarez = False
             zr = 1
         End If
-        If b IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            TextBox1.Text = b - CDbl(TextBox1.Text)
-            b = Nothing
+        If minuend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = minuend - CDbl(TextBox1.Text)
+            minuend = Nothing
             zarez = False
             zr = 1
         End If
-        If c IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            TextBox1.Text = CDbl(TextBox1.Text) * c
-            c = Nothing
+        If multiplicand IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = CDbl(TextBox1.Text) * multiplicand
+            multiplicand = Nothing
             zarez = False
             zr = 1
         End If
         
         ' Division by zero gives Infinity here. The checks above and below this one refuse to act
         ' on that text.
-        If d IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
-            TextBox1.Text = d / CDbl(TextBox1.Text)
-            d = Nothing
+        If dividend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
+            TextBox1.Text = dividend / CDbl(TextBox1.Text)
+            dividend = Nothing
             zarez = False
             zr = 1
         End If
