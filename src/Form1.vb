@@ -2,9 +2,9 @@ Public Class Form1
     Private en As Boolean = False
     ''' <summary>
     ''' augend, minuend, multiplicand and dividend hold the left operand of +, -, * and /, and
-    ''' Nothing means no operation is waiting. m is the memory slot, where 0 means empty.
+    ''' Nothing means no operation is waiting. memory holds the M keys' value, and 0 means empty.
     ''' </summary>
-    Private augend, minuend, multiplicand, dividend As Double?, m As Double
+    Private augend, minuend, multiplicand, dividend As Double?, memory As Double
     Private zarez As Boolean = False
     ''' <summary>
     ''' This is the decimal place the next digit fills after the point, so 1 means tenths.
@@ -45,7 +45,7 @@ Public Class Form1
             Button25.Enabled = True
             en = True
         End If
-        ' The display, the decimal state and a waiting operation reset here. m keeps its value.
+        ' The display, the decimal state and a waiting operation reset here. memory keeps its value.
         TextBox1.Text = "0"
         zarez = False
         zr = 1
@@ -268,27 +268,27 @@ Public Class Form1
     End Sub
 
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
-        ' The display is added to m. As m = 0 means empty, a sum of 0 clears the M sign.
+        ' The display is added to memory. As 0 there means empty, a sum of 0 clears the M sign.
         If CDbl(TextBox1.Text) <> 0 Then
-            m = m + CDbl(TextBox1.Text)
-            Label1.Text = If(m <> 0, "M", "")
+            memory = memory + CDbl(TextBox1.Text)
+            Label1.Text = If(memory <> 0, "M", "")
         End If
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        m = 0
+        memory = 0
         Label1.Text = ""
     End Sub
 
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
-        m = m - CDbl(TextBox1.Text)
-        Label1.Text = If(m <> 0, "M", "")
+        memory = memory - CDbl(TextBox1.Text)
+        Label1.Text = If(memory <> 0, "M", "")
     End Sub
 
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         ' As after =, the decimal state resets, so a later digit extends the recalled value.
-        If m <> 0 Then
-            TextBox1.Text = m
+        If memory <> 0 Then
+            TextBox1.Text = memory
             zarez = False
             zr = 1
         End If
