@@ -1,5 +1,5 @@
 Public Class Form1
-    Private en As Boolean = False
+    Private keysEnabled As Boolean = False
     ''' <summary>
     ''' augend, minuend, multiplicand and dividend hold the left operand of +, -, * and /, and
     ''' Nothing means no operation is waiting. memory holds the M keys' value, and 0 means empty.
@@ -15,7 +15,7 @@ Public Class Form1
 
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         ' The keypad starts disabled, so this key must be pressed first.
-        If en = False Then
+        If keysEnabled = False Then
             Button1.Enabled = True
             Button2.Enabled = True
             Button3.Enabled = True
@@ -43,7 +43,7 @@ Public Class Form1
             Button23.Enabled = True
             Button24.Enabled = True
             Button25.Enabled = True
-            en = True
+            keysEnabled = True
         End If
         ' The display, the decimal state and a waiting operation reset here. memory keeps its value.
         TextBox1.Text = "0"
