@@ -9,7 +9,7 @@ Public Class Form1
     ''' <summary>
     ''' This is the decimal place the next digit fills after the point, so 1 means tenths.
     ''' </summary>
-    Private zr As Integer = 1
+    Private decimalPlace As Integer = 1
     Private jed As Boolean = False
 
 
@@ -48,7 +48,7 @@ Public Class Form1
         ' The display, the decimal state and a waiting operation reset here. memory keeps its value.
         TextBox1.Text = "0"
         zarez = False
-        zr = 1
+        decimalPlace = 1
         augend = Nothing
         minuend = Nothing
         multiplicand = Nothing
@@ -66,10 +66,11 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 1
         End If
         If zarez = True Then
-            ' After the point, a digit adds digit * 10^-zr, or takes it away from a negative value.
-            ' For example, 1.2 with zr = 2 becomes 1.2 + 0.01 * 1 = 1.21 and zr becomes 3.
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 1
-            zr = zr + 1
+            ' After the point, a digit adds digit * 10^-decimalPlace, or takes it away from a
+            ' negative value. For example, 1.2 with decimalPlace = 2 becomes 1.2 + 0.01 * 1 = 1.21
+            ' and decimalPlace becomes 3.
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 1
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -78,8 +79,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 2
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 2
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 2
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -88,8 +89,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 3
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 3
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 3
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -98,8 +99,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 4
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 4
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 4
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -108,8 +109,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 5
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 5
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 5
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -118,8 +119,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 6
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 6
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 6
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -128,8 +129,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 7
         End If
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 7
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 7
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -139,8 +140,8 @@ Public Class Form1
         End If
 
         If zarez = True Then
-            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 8
-            zr = zr + 1
+            TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 8
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -149,8 +150,8 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 9
         End If
             If zarez = True Then
-                TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-zr) * 9
-                zr = zr + 1
+                TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 9
+                decimalPlace = decimalPlace + 1
             End If
     End Sub
 
@@ -159,10 +160,10 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) * 10
         End If
         If zarez = True Then
-            ' This adds nothing, but moving zr on makes the next digit land one place further
-            ' right.
-            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-zr) * 0
-            zr = zr + 1
+            ' This adds nothing, but moving decimalPlace on makes the next digit land one place
+            ' further right.
+            TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-decimalPlace) * 0
+            decimalPlace = decimalPlace + 1
         End If
     End Sub
 
@@ -173,7 +174,7 @@ Public Class Form1
             augend = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
     End Sub
 
@@ -183,7 +184,7 @@ Public Class Form1
             minuend = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
     End Sub
 
@@ -193,7 +194,7 @@ Public Class Form1
             multiplicand = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
     End Sub
 
@@ -203,7 +204,7 @@ Public Class Form1
             dividend = TextBox1.Text
             TextBox1.Text = "0"
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
     End Sub
 
@@ -217,19 +218,19 @@ Public Class Form1
             TextBox1.Text = CDbl(TextBox1.Text) + augend
             augend = Nothing
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
         If minuend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = minuend - CDbl(TextBox1.Text)
             minuend = Nothing
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
         If multiplicand IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = CDbl(TextBox1.Text) * multiplicand
             multiplicand = Nothing
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
         
         ' Division by zero gives Infinity here. The checks above and below this one refuse to act
@@ -238,7 +239,7 @@ Public Class Form1
             TextBox1.Text = dividend / CDbl(TextBox1.Text)
             dividend = Nothing
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
     End Sub
 
@@ -246,7 +247,7 @@ Public Class Form1
         ' A pending operand survives this, so a later = still applies it to the new entry.
         TextBox1.Text = "0"
         zarez = False
-        zr = 1
+        decimalPlace = 1
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
@@ -263,7 +264,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        ' A second press keeps zr, so it has no further effect.
+        ' A second press keeps decimalPlace, so it has no further effect.
         zarez = True
     End Sub
 
@@ -290,7 +291,7 @@ Public Class Form1
         If memory <> 0 Then
             TextBox1.Text = memory
             zarez = False
-            zr = 1
+            decimalPlace = 1
         End If
     End Sub
 End Class
