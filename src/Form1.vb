@@ -5,7 +5,7 @@ Public Class Form1
     ''' Nothing means no operation is waiting. memory holds the M keys' value, and 0 means empty.
     ''' </summary>
     Private augend, minuend, multiplicand, dividend As Double?, memory As Double
-    Private zarez As Boolean = False
+    Private pointPressed As Boolean = False
     ''' <summary>
     ''' This is the decimal place the next digit fills after the point, so 1 means tenths.
     ''' </summary>
@@ -47,7 +47,7 @@ Public Class Form1
         End If
         ' The display, the decimal state and a waiting operation reset here. memory keeps its value.
         TextBox1.Text = "0"
-        zarez = False
+        pointPressed = False
         decimalPlace = 1
         augend = Nothing
         minuend = Nothing
@@ -60,12 +60,12 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If zarez = False Then
+        If pointPressed = False Then
             ' Before the point, a digit shifts the value one place left. For example, 12 becomes
             ' 12 * 10 + 1 = 121, and -12 becomes -12 * 10 - 1 = -121.
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 1
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             ' After the point, a digit adds digit * 10^-decimalPlace, or takes it away from a
             ' negative value. For example, 1.2 with decimalPlace = 2 becomes 1.2 + 0.01 * 1 = 1.21
             ' and decimalPlace becomes 3.
@@ -75,91 +75,91 @@ Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 2
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 2
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 3
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 3
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 4
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 4
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 5
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 5
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 6
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 6
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 7
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 7
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 8
         End If
 
-        If zarez = True Then
+        If pointPressed = True Then
             TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 8
             decimalPlace = decimalPlace + 1
         End If
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10 + If(CDbl(TextBox1.Text) < 0, -1, 1) * 9
         End If
-            If zarez = True Then
+            If pointPressed = True Then
                 TextBox1.Text = CDbl(TextBox1.Text) + If(CDbl(TextBox1.Text) < 0, -1, 1) * 10 ^ (-decimalPlace) * 9
                 decimalPlace = decimalPlace + 1
             End If
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        If zarez = False Then
+        If pointPressed = False Then
             TextBox1.Text = CDbl(TextBox1.Text) * 10
         End If
-        If zarez = True Then
+        If pointPressed = True Then
             ' This adds nothing, but moving decimalPlace on makes the next digit land one place
             ' further right.
             TextBox1.Text = CDbl(TextBox1.Text) + 10 ^ (-decimalPlace) * 0
@@ -173,7 +173,7 @@ Public Class Form1
         If augend Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             augend = TextBox1.Text
             TextBox1.Text = "0"
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
     End Sub
@@ -183,7 +183,7 @@ Public Class Form1
         If minuend Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             minuend = TextBox1.Text
             TextBox1.Text = "0"
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
     End Sub
@@ -193,7 +193,7 @@ Public Class Form1
         If multiplicand Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             multiplicand = TextBox1.Text
             TextBox1.Text = "0"
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
     End Sub
@@ -203,7 +203,7 @@ Public Class Form1
         If dividend Is Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             dividend = TextBox1.Text
             TextBox1.Text = "0"
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
     End Sub
@@ -217,19 +217,19 @@ Public Class Form1
         If augend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = CDbl(TextBox1.Text) + augend
             augend = Nothing
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
         If minuend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = minuend - CDbl(TextBox1.Text)
             minuend = Nothing
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
         If multiplicand IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = CDbl(TextBox1.Text) * multiplicand
             multiplicand = Nothing
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
         
@@ -238,7 +238,7 @@ Public Class Form1
         If dividend IsNot Nothing And TextBox1.Text <> "Infinity" And TextBox1.Text <> "-Infinity" Then
             TextBox1.Text = dividend / CDbl(TextBox1.Text)
             dividend = Nothing
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
     End Sub
@@ -246,7 +246,7 @@ Public Class Form1
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         ' A pending operand survives this, so a later = still applies it to the new entry.
         TextBox1.Text = "0"
-        zarez = False
+        pointPressed = False
         decimalPlace = 1
     End Sub
 
@@ -265,7 +265,7 @@ Public Class Form1
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' A second press keeps decimalPlace, so it has no further effect.
-        zarez = True
+        pointPressed = True
     End Sub
 
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
@@ -290,7 +290,7 @@ Public Class Form1
         ' As after =, the decimal state resets, so a later digit extends the recalled value.
         If memory <> 0 Then
             TextBox1.Text = memory
-            zarez = False
+            pointPressed = False
             decimalPlace = 1
         End If
     End Sub
