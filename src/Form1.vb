@@ -28,8 +28,6 @@ Public Class Form1
             Button10.Enabled = True
             Button11.Enabled = True
             Button12.Enabled = True
-            Button11.Enabled = True
-            Button12.Enabled = True
             Button13.Enabled = True
             Button14.Enabled = True
             Button15.Enabled = True
